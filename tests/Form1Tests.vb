@@ -32,7 +32,7 @@ Public Class Form1Tests
         Assert.Equal("Goodbye Cruel World!!", ClickOnShownForm1("btnGoodbye"))
     End Sub
 
-    Private Function ClickOnShownForm1(button As String) As String
+    Private Function ClickOnShownForm1(ByVal button As String) As String
         Using form As New Form1()
             form.Show()
             DirectCast(form.Controls(button), Button).PerformClick()
