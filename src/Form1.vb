@@ -1,8 +1,5 @@
 Public Class Form1
 
-    ''' <summary>
-    ''' Handles needs the WithEvents field declared in the designer partial.
-    ''' </summary>
     Private Sub btnHello_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHello.Click
         Label1.Text = "Hello World!!"
     End Sub
